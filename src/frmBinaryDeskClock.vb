@@ -8,21 +8,13 @@
 ''' </summary>
 Public Class frmBinaryDeskClock
     ''' <summary>
-    ''' Both handlers write this before each redraw. UpdateTime reads only its own parameter of the
-    ''' same name, which shadows this field.
-    ''' </summary>
-    Dim time As DateTime
-
-    ''' <summary>
     ''' The timer's first tick comes about a second after the form starts, so the lamps are set once
     ''' here. Without this, the form would open showing the images set in the designer. The Handles
     ''' clause wires this up, so the method name does not have to match the form's name.
     ''' </summary>
     Private Sub frmBinaryClock_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        'Get the current day/time
-        time = DateTime.Now
         'Update The Hours, Minutes, And Seconds
-        UpdateTime(time)
+        UpdateTime(DateTime.Now)
     End Sub
 
     ''' <summary>
@@ -31,10 +23,8 @@ Public Class frmBinaryDeskClock
     ''' Tick on the UI thread, so setting Image here needs no marshalling.
     ''' </summary>
     Private Sub tmrSecond_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrSecond.Tick
-        'Get the current day/time
-        time = DateTime.Now
         'Update The Hours, Minutes, And Seconds
-        UpdateTime(time)
+        UpdateTime(DateTime.Now)
     End Sub
 
     'This Subroutine Is To Update The Time Each Second

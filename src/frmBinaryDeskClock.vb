@@ -9,10 +9,9 @@
 Public Class frmBinaryDeskClock
     ''' <summary>
     ''' The timer's first tick comes about a second after the form starts, so the lamps are set once
-    ''' here. Without this, the form would open showing the images set in the designer. The Handles
-    ''' clause wires this up, so the method name does not have to match the form's name.
+    ''' here. Without this, the form would open showing the images set in the designer.
     ''' </summary>
-    Private Sub frmBinaryClock_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmBinaryDeskClock_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Update The Hours, Minutes, And Seconds
         UpdateTime(DateTime.Now)
     End Sub
